@@ -1,0 +1,7 @@
+<%@ Page Inherits="WebApp.SyncPage" %>
+<html>
+<body>
+<asp:Label ID="Label1" runat="server" /><br />
+<asp:Label ID="Label2" runat="server" />
+</body>
+</html>
