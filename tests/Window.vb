@@ -1,16 +1,18 @@
 Imports TestWebService
 
+' The tests share the one web host and the one window thread: they run one after the other.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
-''' Opens the program's window as its start does and clicks its buttons. Every test shares one
-''' window on one thread, because the Windows Forms driver under Mono belongs to the thread that
-''' first used it.
+''' Opens the program's window as its start does, for each test anew, and clicks its buttons. All
+''' windows live on one thread, because the Windows Forms driver under Mono belongs to the thread
+''' that first used it.
 ''' </summary>
 Public Class Window
     Private Shared ui As System.Threading.Thread
-    Private Shared form As FormTestWebService
     Private Shared ReadOnly queue As New System.Collections.Concurrent.BlockingCollection(Of Action)
 
-    ''' <summary>Runs work on the window's thread and waits for it.</summary>
+    ''' <summary>Opens a window, runs work with it on the window thread, closes it and waits.</summary>
     Public Shared Sub Run(work As Action(Of FormTestWebService))
         SyncLock queue
             If ui Is Nothing Then
@@ -28,12 +30,12 @@ Public Class Window
         Using done As New System.Threading.ManualResetEventSlim()
             queue.Add(Sub()
                           Try
-                              If form Is Nothing Then
-                                  form = New FormTestWebService()
+                              Using form As New FormTestWebService()
                                   form.Show()
                                   Application.DoEvents()
-                              End If
-                              work(form)
+                                  work(form)
+                                  form.Close()
+                              End Using
                           Catch ex As Exception
                               failure = ex
                           End Try
@@ -44,17 +46,23 @@ Public Class Window
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Fills the named text boxes, clicks the button and returns what it appended.</summary>
+    ''' <summary>
+    ''' Sets the named inputs (text boxes, or "True"/"False" for a check box) after the defaults,
+    ''' clicks the button and returns what it appended to the result box.
+    ''' </summary>
     Public Shared Function Click(button As String, ParamArray inputs() As String) As String
         Dim appended As String = Nothing
         Run(Sub(f)
                 For i As Integer = 0 To inputs.Length - 2 Step 2
-                    CType(f.Controls.Find(inputs(i), True)(0), TextBox).Text = inputs(i + 1)
+                    Dim input As Control = f.Controls.Find(inputs(i), True)(0)
+                    If TypeOf input Is CheckBox Then
+                        CType(input, CheckBox).Checked = CBool(inputs(i + 1))
+                    Else
+                        input.Text = inputs(i + 1)
+                    End If
                 Next
-                Dim res As TextBox = CType(f.Controls.Find("TextBoxRes", True)(0), TextBox)
-                Dim before As Integer = res.Text.Length
                 CType(f.Controls.Find(button, True)(0), Button).PerformClick()
-                appended = res.Text.Substring(before)
+                appended = f.Controls.Find("TextBoxRes", True)(0).Text
             End Sub)
         Return appended
     End Function
