@@ -4,9 +4,9 @@ Imports TestWebService
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Opens the program's window as its start does, for each test anew, and clicks its buttons. All
-''' windows live on one thread, because the Windows Forms driver under Mono belongs to the thread
-''' that first used it.
+''' Opens the program's window as its start does, for each test anew, and clicks its buttons: the
+''' program's application object is made first, as its start makes it. All windows live on one
+''' thread, because the Windows Forms driver under Mono belongs to the thread that first used it.
 ''' </summary>
 Public Class Window
     Private Shared ui As System.Threading.Thread
@@ -16,6 +16,7 @@ Public Class Window
     Public Shared Sub Run(work As Action(Of FormTestWebService))
         SyncLock queue
             If ui Is Nothing Then
+                Activator.CreateInstance(GetType(FormTestWebService).Assembly.GetType("TestWebService.My.MyApplication"), True)
                 ui = New System.Threading.Thread(Sub()
                                                      For Each a In queue.GetConsumingEnumerable()
                                                          a()
