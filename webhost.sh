@@ -7,6 +7,7 @@ top=$(cd "$(dirname "$0")" && pwd)
 run=/tmp/backend-webhost
 case "${1:-}" in
   start)
+    bash "$0" stop
     mkdir -p "$run"
     cat > "$run/nginx.conf" <<CONF
 pid $run/nginx.pid;
