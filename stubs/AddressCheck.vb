@@ -62,11 +62,9 @@ Public Module AddressCheck
 
     ''' <summary>The post code's towns, each followed by its districts as "town OT district".</summary>
     Public Function GetOrteOrtsteile(UN As String, PW As String, Plz As String) As TAddressResult
-        Dim res As New TAddressResult
-        If Not Allowed(UN, PW) Then Return Done(res, AccessDenied)
-        Dim p As String()() = Places(Plz)
-        If p.Length = 0 Then Return Done(res, 2)
-        res.Orte = p.SelectMany(Function(r) {r(2)}.Concat(r(3).Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(t) r(2) & " OT " & t))).ToArray()
+        Dim res As TAddressResult = GetPlzType(UN, PW, Plz)
+        If res.Result < 100 Then Return res
+        res.Orte = Places(Plz).SelectMany(Function(r) {r(2)}.Concat(r(3).Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(t) r(2) & " OT " & t))).ToArray()
         Return Done(res, 1)
     End Function
 
