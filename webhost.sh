@@ -43,14 +43,13 @@ CONF
     echo "web host started: http://localhost/WebApp/SyncPage.aspx"
     ;;
   stop)
-    [ -f "$run/nginx.pid" ] && nginx -c "$run/nginx.conf" -s stop 2>/dev/null || true
-    while [ -f "$run/nginx.pid" ]; do sleep 0.2; done
-    if [ -f "$run/fastcgi.pid" ]; then
-      pid=$(cat "$run/fastcgi.pid")
+    for f in "$run/nginx.pid" "$run/fastcgi.pid"; do
+      [ -f "$f" ] || continue
+      pid=$(cat "$f")
       kill "$pid" 2>/dev/null || true
       while kill -0 "$pid" 2>/dev/null; do sleep 0.2; done
-    fi
-    rm -f "$run/fastcgi.pid"
+      rm -f "$f"
+    done
     ;;
   *) echo "usage: bash webhost.sh start|stop" >&2; exit 2 ;;
 esac
