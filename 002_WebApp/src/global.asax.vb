@@ -12,16 +12,18 @@ Public Class [Global]
 
         ' Only this path calls the service. Any other path gets an empty MyAsyncResult, which
         ' reports itself completed and synchronous so the request goes on without waiting.
-        If Request.Url.AbsolutePath = "/WebApp/PreRequestHandlerPage.aspx" Then
+        If String.Compare(Request.Url.AbsolutePath, "/WebApp/PreRequestHandlerPage.aspx", True) = 0 Then
             Dim WebService As MyProxy = New MyProxy()
 
             WebService.Res = New MyAsyncResult()
-            WebService.Res.result1 = WebService.BeginMethod1(500, AddressOf MyCallback, WebService)
-            WebService.Res.result2 = WebService.BeginMethod1(300, AddressOf MyCallback, WebService)
-
             WebService.Res.Callback = cb
             WebService.Res.State = extraData
             WebService.Res.Proxy = WebService
+
+            WebService.Res.result1 = WebService.BeginMethod1(500, AddressOf MyCallback, WebService)
+            WebService.Res.result2 = WebService.BeginMethod1(300, AddressOf MyCallback, WebService)
+            ' Both results are stored: this step counts as the third of the three that MyCallback waits for.
+            MyCallback(WebService.Res.result2)
 
             Return WebService.Res
         Else
@@ -30,13 +32,13 @@ Public Class [Global]
 
     End Function
     ''' <summary>
-    ''' Runs once as each service call finishes. ASP.NET is signalled only when the combined result
-    ''' shows both calls completed.
+    ''' Runs once as each service call finishes, and once when BeginPreRequestHandlerExecute has stored
+    ''' both results. ASP.NET is signalled once, by the last of the three.
     ''' </summary>
     Public Sub MyCallback(ByVal ar As IAsyncResult)
         Dim WebService As MyProxy = ar.AsyncState
 
-        If WebService.Res.IsCompleted Then
+        If Threading.Interlocked.Decrement(WebService.Res.Pending) = 0 Then
             WebService.Res.Callback(WebService.Res)
         End If
 
@@ -48,7 +50,7 @@ Public Class [Global]
     Public Sub EndPreRequestHandlerExecute(ByVal ar As IAsyncResult)
 
         'すべてのリクエストでこの処理は行われます
-        If Request.Url.AbsolutePath = "/WebApp/PreRequestHandlerPage.aspx" Then
+        If String.Compare(Request.Url.AbsolutePath, "/WebApp/PreRequestHandlerPage.aspx", True) = 0 Then
 
             Dim Res As MyAsyncResult = ar
             Dim WebService As MyProxy = Res.Proxy
@@ -89,6 +91,8 @@ Public Class [Global]
         Public Callback As AsyncCallback
         Public State As Object
         Public Proxy As MyProxy
+        ' The two service calls and the storing of their results still to finish.
+        Public Pending As Integer = 3
         Public ReadOnly Property AsyncState() As Object Implements System.IAsyncResult.AsyncState
             Get
                 ' With no calls started, no state is handed back.
