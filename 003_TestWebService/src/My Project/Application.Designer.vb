@@ -18,8 +18,8 @@ Namespace My
             Me.SaveMySettingsOnExit = true
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
             ' The window calls the services synchronously on its own thread. Under Mono, a Windows Forms
-            ' synchronization context on that thread lets a call wait for ever now and then, so none is
-            ' installed; the window's code does not use one.
+            ' synchronization context on that thread now and then keeps a call waiting until it times out,
+            ' so none is installed; the window's code does not use one.
             Global.System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = false
         End Sub
         
