@@ -326,4 +326,196 @@ Namespace WebKtoPruef
         End Sub
     End Class
     
+    ''' <summary>
+    ''' Message contract for TestBic. With IsWrapped true, the body members travel inside one
+    ''' element named by WrapperName in WrapperNamespace. Both strings must match the service's
+    ''' operation exactly or the request is not recognised.
+    ''' </summary>
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="TestBic", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class TestBicRequest
+        
+        ''' <summary>
+        ''' Body members use an empty namespace, so their elements are unqualified under the
+        ''' namespaced wrapper. Order fixes the element position: UN first, then PW, then Bic.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public UN As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=1)>  _
+        Public PW As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=2)>  _
+        Public Bic As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal UN As String, ByVal PW As String, ByVal Bic As String)
+            MyBase.New
+            Me.UN = UN
+            Me.PW = PW
+            Me.Bic = Bic
+        End Sub
+    End Class
+    
+    ''' <summary>
+    ''' Reply to TestBic. Element names come from the field names, so renaming a field changes which
+    ''' reply element it is read from.
+    ''' </summary>
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="TestBicResponse", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class TestBicResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public BankName As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=1)>  _
+        Public ServiceSCT As Integer
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=2)>  _
+        Public ServiceSDD As Integer
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=3)>  _
+        Public ServiceB2B As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal BankName As String, ByVal ServiceSCT As Integer, ByVal ServiceSDD As Integer, ByVal ServiceB2B As Integer)
+            MyBase.New
+            Me.BankName = BankName
+            Me.ServiceSCT = ServiceSCT
+            Me.ServiceSDD = ServiceSDD
+            Me.ServiceB2B = ServiceB2B
+        End Sub
+    End Class
+    
+    ''' <summary>
+    ''' TestCc request: the same UN and PW prefix as every other request, followed by the single Cc
+    ''' string.
+    ''' </summary>
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="TestCc", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class TestCcRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public UN As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=1)>  _
+        Public PW As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=2)>  _
+        Public Cc As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal UN As String, ByVal PW As String, ByVal Cc As String)
+            MyBase.New
+            Me.UN = UN
+            Me.PW = PW
+            Me.Cc = Cc
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="TestCcResponse", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class TestCcResponse
+        
+        ''' <summary>
+        ''' Result comes before ResultText in the reply body. The flattened TestCc returns Result
+        ''' and hands ResultText back through a ByRef argument.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public Result As Integer
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=1)>  _
+        Public ResultText As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal Result As Integer, ByVal ResultText As String)
+            MyBase.New
+            Me.Result = Result
+            Me.ResultText = ResultText
+        End Sub
+    End Class
+    
+    ''' <summary>
+    ''' EditorBrowsable Advanced hides this type from default IntelliSense listings, which steers
+    ''' callers to the flattened Search overloads that build it.
+    ''' </summary>
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="Search", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class SearchRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public UN As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=1)>  _
+        Public PW As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=2)>  _
+        Public SearchString As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=3)>  _
+        Public C As String
+        
+        ''' <summary>
+        ''' Fragments is an Integer, so a caller that never sets it sends 0 rather than leaving the
+        ''' element out.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=4)>  _
+        Public Fragments As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal UN As String, ByVal PW As String, ByVal SearchString As String, ByVal C As String, ByVal Fragments As Integer)
+            MyBase.New
+            Me.UN = UN
+            Me.PW = PW
+            Me.SearchString = SearchString
+            Me.C = C
+            Me.Fragments = Fragments
+        End Sub
+    End Class
+    
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="SearchResponse", WrapperNamespace:="urn:KtoPruefIntf-IKtoPruef", IsWrapped:=true),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute()>  _
+    Public Class SearchResponse
+        
+        ''' <summary>
+        ''' The brackets escape the Visual Basic keyword, and the body element keeps the name
+        ''' "return". If the reply has no such element the array stays Nothing, so callers of Search
+        ''' should handle Nothing as well as an empty array.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="", Order:=0)>  _
+        Public [return]() As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return]() As String)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
 End Namespace
