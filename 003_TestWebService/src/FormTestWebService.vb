@@ -31,20 +31,20 @@ Public Class FormTestWebService
         Dim BankName As String = ""
         Dim BankInfo As String = ""
         Dim Iban As String = ""
-        Dim BIc As String = ""
+        Dim Bic As String = ""
 
         ' Credentials are read from the text boxes on every call. Changed values apply on the next
         ' click without recreating the client.
         res = KtoClient.TestBlzKto(TextBoxUN.Text, TextBoxPW.Text,
                                    TextBoxBlz.Text, TextBoxKto.Text, "", 0, "",
-                                   resTxt, BankName, BankInfo, Iban, BIc)
+                                   resTxt, BankName, BankInfo, Iban, Bic)
 
         ' The output strings start as "". Any value the service leaves unset is logged as empty,
         ' not as Nothing.
         TextBoxRes.AppendText("Ergebnis: " & res.ToString & " (" & resTxt & ")" & vbNewLine)
         TextBoxRes.AppendText("Bankname: " & BankName & vbNewLine)
         TextBoxRes.AppendText("IBAN: " & Iban & vbNewLine)
-        TextBoxRes.AppendText("BIC: " & BIc & vbNewLine)
+        TextBoxRes.AppendText("BIC: " & Bic & vbNewLine)
     End Sub
 
     Private Sub ButtonTestIbanBic_Click(sender As Object, e As EventArgs) Handles ButtonTestIbanBic.Click
