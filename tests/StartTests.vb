@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 Public Class StartTests
-    ''' <summary>J1: the window opens and its Load makes the four clients from the configuration.</summary>
+    ''' <summary>The window opens and its Load makes the four clients from the configuration.</summary>
     <Fact>
     Public Sub WindowLoadCreatesTheFourClientsFromTheConfiguration()
         Window.Run(Sub(f)
@@ -24,14 +24,14 @@ Public Class StartTests
         Return spans.Cast(Of Match)().Select(Function(m) New DateTime() {DateTime.Parse(m.Groups(3).Value), DateTime.Parse(m.Groups(4).Value)}).ToArray()
     End Function
 
-    ''' <summary>J12: the second call starts only after the first has ended.</summary>
+    ''' <summary>The second call starts only after the first has ended.</summary>
     <Fact>
     Public Sub SyncPageMakesTheTwoCallsOneAfterTheOther()
         Dim c = Calls("SyncPage.aspx")
         Assert.True(c(1)(0) >= c(0)(1))
     End Sub
 
-    ''' <summary>J13: both calls run at the same time.</summary>
+    ''' <summary>Both calls run at the same time.</summary>
     <Fact>
     Public Sub AsyncPageMakesTheTwoCallsAtTheSameTime()
         Dim c = Calls("AsyncPage.aspx")
